@@ -145,7 +145,7 @@ Public Class Form1
             For i = 0 To dirs.Length - 1
                 ' Each subfolder path is rebuilt from the current folder plus its last path
                 ' segment. The recursion keeps going while subdirs is True.
-                check(sfolder & dirs(i).Substring(dirs(i).LastIndexOf("\")))
+                check(sfolder & dirs(i).Substring(dirs(i).LastIndexOf(Path.DirectorySeparatorChar)))
             Next
         End If
 
