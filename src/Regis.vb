@@ -1,0 +1,9 @@
+Public Class Regis
+
+    Public Sub New(ByVal f As Single)
+        MyBase.New()
+        InitializeComponent()
+        ScaleDialog(Me, f)
+    End Sub
+
+End Class
