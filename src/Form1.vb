@@ -113,7 +113,14 @@ Public Class Form1
     End Sub
     Private Sub check(ByVal sfolder As String)
         ' Getting file names
-        Dim files() As String = Directory.GetFiles(sfolder)
+        Dim files() As String
+        Try
+            files = Directory.GetFiles(sfolder)
+        Catch ex As UnauthorizedAccessException
+            ' A folder that may not be read is listed in place of its files, and the scan goes on.
+            ListBox1.Items.Add(sfolder)
+            Exit Sub
+        End Try
         Dim file As FileInfo
         For Each s As String In files
             file = New FileInfo(s)
@@ -123,9 +130,7 @@ Public Class Form1
                CheckBox1.Checked And s.ToLower.EndsWith("mid") Or _
               CheckBox2.Checked And CType(YamahaCommon.exts, IList).Contains(s.ToLower.Substring(s.LastIndexOf(".") + 1)) Then
                 Try
-                    ' Any exception inside the Try, this attribute change included, puts the file
-                    ' on the list.
-                    file.Attributes = FileAttributes.Normal
+                    ' Any exception inside the Try puts the file on the list.
                     ' A file counts as valid only if Import throws nothing. The sequence itself is
                     ' not used.
                     Dim midiFile As MidiSequence = MidiSequence.Import(s)

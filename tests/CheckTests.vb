@@ -12,6 +12,7 @@ Public Class CheckTests
         Dim folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(Path.Combine(folder, "sub"))
         File.WriteAllBytes(Path.Combine(folder, "good.mid"), Header.Concat(Track).ToArray())
+        File.SetAttributes(Path.Combine(folder, "good.mid"), FileAttributes.ReadOnly)
         File.WriteAllBytes(Path.Combine(folder, "bad.mid"), Header.Concat(Truncated).ToArray())
         File.WriteAllBytes(Path.Combine(folder, "good.sty"), Header.Concat(Track).Concat(Casm).ToArray())
         File.WriteAllText(Path.Combine(folder, "bad.sty"), "not a style")
@@ -33,6 +34,8 @@ Public Class CheckTests
             CallPrivate(form, "check", folder)
             Dim listed = CType(GetMember(form, "ListBox1"), ListBox).Items.Cast(Of String)()
             Assert.Equal(expected, String.Join(" ", listed.Select(Function(s) Path.GetFileName(s)).OrderBy(Function(s) s)))
+            ' Checking leaves the user's files as they were.
+            Assert.True(File.GetAttributes(Path.Combine(folder, "good.mid")).HasFlag(FileAttributes.ReadOnly))
         End Using
         Directory.Delete(folder, True)
     End Sub
