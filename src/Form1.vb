@@ -53,16 +53,16 @@ Public Class Form1
         If userFile.Exists Then
             Dim r As StreamReader
             r = New StreamReader(userFileName, True)
-            Dim scalefactor As Integer
+            Dim level As Integer
             ' The file holds the level index 0 to 5 written by mainScale. If there are several
             ' lines, the last one wins. An empty file leaves the level at 0 and f at 1.
             While Not r.Peek() = -1
-                scalefactor = r.ReadLine()
-                f = step_f ^ scalefactor
+                level = r.ReadLine()
+                f = step_f ^ level
             End While
             r.Close()
             ' This call rewrites the same level to the file before resizing.
-            mainScale(f, scalefactor)
+            mainScale(f, level)
         End If
 
         ' find Copyright
@@ -239,11 +239,11 @@ Public Class Form1
         mainScale(f, 5)
     End Sub
 
-    Private Sub mainScale(ByVal f As Single, ByVal sze As Integer)
+    Private Sub mainScale(ByVal f As Single, ByVal level As Integer)
         Dim w As StreamWriter
         ' The level is persisted before resizing, so the next start reopens at this size.
         w = New StreamWriter(userFileName, False)
-        w.Write(sze)
+        w.Write(level)
         w.Close()
 
         ' Scale multiplies the current size, so the target factor is turned into a relative one.
