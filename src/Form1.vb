@@ -133,7 +133,7 @@ Public Class Form1
                     ' Any exception inside the Try puts the file on the list.
                     ' A file counts as valid only if Import throws nothing. The sequence itself is
                     ' not used.
-                    Dim midiFile As MidiSequence = MidiSequence.Import(s)
+                    MidiSequence.Import(s)
                 Catch
                     ListBox1.Items.Add(file.FullName)
                 End Try
